@@ -1,0 +1,492 @@
+Imports System.IO
+
+
+Public Class Form1
+
+   
+
+
+
+    Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+
+    End Sub
+
+    Private Sub ВыходToolStripMenuItem3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ВыходToolStripMenuItem3.Click
+        Application.Exit()
+    End Sub
+
+    Private Sub ОПрограммеToolStripMenuItem3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ОПрограммеToolStripMenuItem3.Click
+        AboutBox1.Show()
+    End Sub
+
+    Private Sub ВДругуюToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ВДругуюToolStripMenuItem.Click
+        Me.FolderBrowserDialog1.ShowDialog()
+        ' The same three file names are used by every signing command, so renaming any of them
+        ' breaks signing.
+        My.Computer.Network.DownloadFile("http://certs.example/wp-content/cert/signapk.jar", Me.FolderBrowserDialog1.SelectedPath + "/signapk.jar")
+        My.Computer.Network.DownloadFile("http://certs.example/wp-content/cert/testkey.pk8", Me.FolderBrowserDialog1.SelectedPath + "/testkey.pk8")
+        My.Computer.Network.DownloadFile("http://certs.example/wp-content/cert/testkey.x509.pem", Me.FolderBrowserDialog1.SelectedPath + "/testkey.x509.pem")
+        MsgBox("Сертификаты скачены и установлены", vbInformation)
+
+    End Sub
+
+    Private Sub ВЭтуПапкуToolStripMenuItem3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ВЭтуПапкуToolStripMenuItem3.Click
+
+        ' These are relative paths, so the files land in the current working directory, the folder
+        ' the signing commands expect.
+        My.Computer.Network.DownloadFile("http://certs.example/wp-content/cert/signapk.jar", "signapk.jar")
+        My.Computer.Network.DownloadFile("http://certs.example/wp-content/cert/testkey.pk8", "testkey.pk8")
+        My.Computer.Network.DownloadFile("http://certs.example/wp-content/cert/testkey.x509.pem", "testkey.x509.pem")
+        MsgBox("Сертификаты скачены и установлены", vbInformation)
+
+    End Sub
+
+    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+        ' This only previews the commands in TextBox3; Button4 runs them.
+        Me.TextBox3.Text = "cd """ + Me.TextBox1.Text + """"
+        Me.TextBox3.Text = Me.TextBox3.Text + vbCrLf + "java -jar signapk.jar testkey.x509.pem testkey.pk8 """ + Me.TextBox2.Text + """ """ + Me.TextBox5.Text + """"
+    End Sub
+
+    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
+        ' TextBox3 must already hold at least two lines, the cd and the java command, as Button2
+        ' or Button3 writes them. Otherwise Lines(1) does not exist.
+        Shell("CMD /C " + Me.TextBox3.Lines(0) + "&&" + Me.TextBox3.Lines(1), vbNormalFocus)
+    End Sub
+
+    Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button7.Click
+        Shell("explorer.exe c:\sdk", vbNormalFocus)
+    End Sub
+
+    Private Sub Button1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+
+        Me.OpenFileDialog1.ShowDialog()
+
+        If OpenFileDialog1.FileName <> "" Then
+            Try
+
+                Me.TextBox4.Text = Me.OpenFileDialog1.FileName
+                ' TextBox2 is set before the checks below. Its TextChanged handler re-enables
+                ' Button3 and TextBox5, so a failing check can still disable them afterwards.
+                Me.TextBox2.Text = Me.OpenFileDialog1.SafeFileName
+
+                Dim s As System.IO.FileInfo
+                Dim sc As String
+                Dim ansi As String
+                Dim coding As String
+
+                s = My.Computer.FileSystem.GetFileInfo(Me.TextBox4.Text)
+                sc = s.DirectoryName 'Директория
+                Me.TextBox1.Text = sc
+                ' The default output name gets a prefix, for example app.apk becomes sign_app.apk.
+                Me.TextBox5.Text = "sign_" + Me.OpenFileDialog1.SafeFileName
+
+                ansi = Dir(sc + "/signapk.jar")
+                coding = Dir(sc + "/testkey.pk8")
+                Dim errr As String
+                errr = Dir(sc + "/testkey.x509.pem")
+                ' A String compared with Nothing equals an empty string, so this catches the ""
+                ' Dir returns for a missing file.
+                If ansi = Nothing Then
+                    MsgBox("В данной директории отсутствуют файл подписи и сертификаты.Скачать файл попдписи и сертификаты Вы " + _
+                           " можете по ссылке http://tools.example/cer/SignAPK.zip", vbCritical)
+                    Me.Button3.Enabled = False
+                    Me.TextBox5.Enabled = False
+                    Exit Sub
+                End If
+                If coding = Nothing Then
+                    MsgBox("В данной директории отсутствуют файл подписи и сертификаты.Скачать файл попдписи и сертификаты Вы " + _
+                           " можете по ссылке http://tools.example/cer/SignAPK.zip", vbCritical)
+                    Me.Button3.Enabled = False
+                    Me.TextBox5.Enabled = False
+                    Exit Sub
+                End If
+
+                If errr = Nothing Then
+                    MsgBox("В данной директории отсутствуют файл подписи и сертификаты.Скачать файл попдписи и сертификаты Вы " + _
+                           " можете по ссылке http://tools.example/cer/SignAPK.zip", vbCritical)
+                    Me.Button3.Enabled = False
+                    Me.TextBox5.Enabled = False
+                    Exit Sub
+                End If
+            Catch
+                MsgBox("Ошибка открытия файла.")
+            End Try
+        End If
+    End Sub
+
+    Private Sub Button3_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
+        ' Input and output are both resolved in TextBox1's folder. Equal names would make signapk
+        ' write to the file it is reading.
+        If Me.TextBox2.Text = Me.TextBox5.Text Then
+            MsgBox("Название файлов не могут совпадать", vbCritical)
+        Else
+
+            If Me.TextBox5.Text = "" Then
+                MsgBox("Дайте имя выходящему файлу", vbInformation)
+            Else
+                Button1.Enabled = False
+                Button3.Enabled = False
+                Me.TextBox5.Enabled = False
+
+                Me.TextBox3.Text = "cd """ + Me.TextBox1.Text + """"
+                Me.TextBox3.Text = Me.TextBox3.Text + vbCrLf + "java -jar signapk.jar testkey.x509.pem testkey.pk8 """ + Me.TextBox2.Text + """ """ + Me.TextBox5.Text + """"
+                ' Shell returns as soon as cmd starts, and the window is hidden. Completion is
+                ' detected only by Timer5 polling for the output file. The "&&" runs java only if
+                ' the cd succeeded.
+                Shell("CMD /C " + Me.TextBox3.Lines(0) + "&&" + Me.TextBox3.Lines(1), vbHide)
+                ' Timer5 re-enables Button1, Button3 and TextBox5 once TextBox1 + "/" + TextBox5
+                ' exists. Until then the three stay disabled, so a second signing cannot start.
+                Timer5.Start()
+
+
+            End If
+        End If
+    End Sub
+
+    Private Sub TextBox2_TextChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox2.TextChanged
+        Me.TextBox5.Enabled = True
+        Button3.Enabled = True
+    End Sub
+
+    Private Sub RadioButton1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton1.CheckedChanged
+        Me.Button5.Enabled = True
+        Me.Button6.Enabled = False
+        Me.CheckBox1.Enabled = False
+        ' Signing after the build applies only to packing, so unpack mode clears and locks the
+        ' option.
+        Me.CheckBox1.Checked = False
+        Me.Button8.Text = "Распоковать APK"
+
+    End Sub
+
+    Private Sub RadioButton2_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton2.CheckedChanged
+        Me.Button5.Enabled = False
+        Me.Button6.Enabled = True
+        Me.CheckBox1.Enabled = True
+        Me.Button8.Text = "Запоковать APK"
+    End Sub
+
+    Private Sub CheckBox1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox1.CheckedChanged
+        If Me.CheckBox1.Checked = True Then
+            Me.Button9.Enabled = True
+            ' This appends to the text RadioButton2 set, and unchecking restores that base text.
+            ' The suffix therefore appears only once per check.
+            Me.Button8.Text = Me.Button8.Text + " и подписать его"
+        Else
+            Me.Button9.Enabled = False
+            Me.Button8.Text = "Запоковать APK"
+        End If
+    End Sub
+
+    Private Sub TextBox6_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox6.TextChanged
+        Me.Button8.Enabled = True
+
+    End Sub
+
+    Private Sub TextBox7_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox7.TextChanged
+        Me.Button8.Enabled = True
+    End Sub
+
+    Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
+
+        OpenFileDialog2.ShowDialog()
+
+        If OpenFileDialog2.FileName <> "" Then
+            Try
+
+
+                Me.TextBox6.Text = OpenFileDialog2.FileName
+                Me.TextBox8.Text = OpenFileDialog2.SafeFileName
+
+                Dim sc As String
+                Dim s As System.IO.FileInfo
+
+                s = My.Computer.FileSystem.GetFileInfo(Me.TextBox6.Text)
+                sc = s.DirectoryName 'Директория
+                Me.TextBox9.Text = sc
+            Catch
+                MsgBox("Ошибка открытия файла.")
+            End Try
+        End If
+    End Sub
+
+    Private Sub Button8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button8.Click
+        If Me.CheckBox1.Checked = True Then
+            ' The empty "ok" folder is a marker. mkdir runs only after apktool b exits
+            ' successfully, and Timer4 waits for it to appear.
+            Shell("CMD /C cd """ + Me.TextBox10.Text + """&&apktool b &&mkdir ok", vbNormalFocus)
+            Me.Timer4.Enabled = True
+
+
+        ElseIf Me.RadioButton1.Checked = True Then
+            ' In "start", the first quoted argument is the window title. The empty "" lets the
+            ' quoted folder path be taken as the folder to open.
+            Shell("CMD /C cd """ + Me.TextBox9.Text + """&&apktool d """ + Me.TextBox8.Text + """&&@echo Выполнено ;)&&pause&&start """" """ + Me.TextBox9.Text + """", vbNormalFocus)
+        ElseIf Me.RadioButton2.Checked = True Then
+            Shell("CMD /C cd """ + Me.TextBox10.Text + """&&apktool b &&@echo Выполнено ;)&&pause&&start """" """ + Me.TextBox10.Text + """", vbNormalFocus)
+
+        End If
+    End Sub
+
+    Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
+        OpenFileDialog3.ShowDialog()
+        If OpenFileDialog3.FileName <> "" Then
+            Try
+
+
+                Me.TextBox7.Text = OpenFileDialog3.FileName
+                Me.TextBox11.Text = OpenFileDialog3.SafeFileName
+
+                Dim sc As String
+                Dim s As System.IO.FileInfo
+
+                s = My.Computer.FileSystem.GetFileInfo(Me.TextBox7.Text)
+                sc = s.DirectoryName 'Директория
+                Me.TextBox10.Text = sc
+            Catch
+                MsgBox("Ошибка открытия файла.")
+            End Try
+        End If
+    End Sub
+
+    Private Sub Button10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button10.Click
+        Me.TextBox12.Text = ""
+        Dim filename As String()
+        ' apktool b writes its result to the dist folder under the project folder.
+        filename = System.IO.Directory.GetFiles(TextBox10.Text + "\dist\")
+
+        Dim i As Integer
+        For i = 0 To filename.Length - 1
+            Me.TextBox12.Text = Me.TextBox12.Text + filename(i) + vbNewLine
+        Next
+        Dim s As System.IO.FileInfo
+        Dim sc As String
+        s = My.Computer.FileSystem.GetFileInfo(Me.TextBox12.Text)
+        sc = s.Name
+        Me.TextBox13.Text = sc
+
+    End Sub
+
+    Private Sub Button9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button9.Click
+        Me.FolderBrowserDialog2.ShowDialog()
+        Dim saser As String
+        Dim coding As String
+        Dim ansi As String
+        ansi = Dir(Me.FolderBrowserDialog2.SelectedPath + "/signapk.jar")
+        coding = Dir(Me.FolderBrowserDialog2.SelectedPath + "/testkey.pk8")
+        saser = Dir(Me.FolderBrowserDialog2.SelectedPath + "/testkey.x509.pem")
+        ' The ElseIf chain reports only the first missing file. Button8 is enabled only when all
+        ' three signing files are present.
+        If ansi = "" Then
+            MsgBox("В данной директории отсутствуют файл подписи и сертификаты.Скачать файл попдписи и сертификаты Вы " + _
+                   " можете по ссылке http://tools.example/cer/SignAPK.zip", vbCritical)
+            Me.Button8.Enabled = False
+        ElseIf coding = "" Then
+            MsgBox("В данной директории отсутствуют файл подписи и сертификаты.Скачать файл попдписи и сертификаты Вы " + _
+                   " можете по ссылке http://tools.example/cer/SignAPK.zip", vbCritical)
+            Me.Button8.Enabled = False
+        ElseIf saser = "" Then
+            MsgBox("В данной директории отсутствуют файл подписи и сертификаты.Скачать файл попдписи и сертификаты Вы " + _
+                   " можете по ссылке http://tools.example/cer/SignAPK.zip", vbCritical)
+            Me.Button8.Enabled = False
+        Else
+            Me.Button8.Enabled = True
+        End If
+
+    End Sub
+
+    Private Sub ПроверитьНаличиеФайловToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ATE.Click
+        Shell("ATE.snapshot/ATE.snapshot.exe", vbNormalFocus)
+        Me.WindowState = FormWindowState.Minimized
+    End Sub
+
+    ''' <summary>
+    ''' Copies the built package into the certificate folder chosen through Button9, once the file
+    ''' exists in dist.
+    ''' </summary>
+    Private Sub Timer2_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer2.Tick
+        Dim ansi As String
+        ansi = Dir(TextBox10.Text + "\dist\" + TextBox13.Text)
+        If ansi <> "" Then
+            Timer2.Enabled = False
+            FileCopy(TextBox12.Text, FolderBrowserDialog2.SelectedPath + "/" + TextBox13.Text)
+        End If
+    End Sub
+
+
+    Private Sub Button11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button11.Click
+        FileCopy(TextBox12.Text, FolderBrowserDialog2.SelectedPath + "/" + TextBox13.Text)
+
+    End Sub
+
+    ''' <summary>
+    ''' Waits until Timer2's copy of the built file is in the certificate folder before signing it.
+    ''' </summary>
+    Private Sub Timer3_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer3.Tick
+        Dim pa As String
+        pa = Dir(FolderBrowserDialog2.SelectedPath + "\" + TextBox13.Text)
+        If pa <> "" Then
+            Timer3.Enabled = False
+            ' Signs inside the certificate folder because signapk.jar and the keys are named
+            ' relatively. It also removes the "ok" marker; if the marker stayed, the next build
+            ' would trigger Timer4 at once. Example: app.apk becomes sign_app.apk.
+            Shell("CMD /C cd """ + FolderBrowserDialog2.SelectedPath + """&&java -jar signapk.jar testkey.x509.pem testkey.pk8 """ + TextBox13.Text + """ ""sign_" + TextBox13.Text + """&&rmdir """ + TextBox10.Text + "\ok""&&pause&&start """" """ + FolderBrowserDialog2.SelectedPath + """", vbNormalFocus)
+
+        End If
+
+
+    End Sub
+
+    ''' <summary>
+    ''' First stage of build-and-sign. Once the "ok" marker exists, it reads the built file from the
+    ''' project's dist folder into TextBox12 and TextBox13. It then starts Timer2, which copies the
+    ''' file, and Timer3, which signs it.
+    ''' </summary>
+    Private Sub Timer4_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer4.Tick
+        Dim a As String
+        ' FileAttribute.Directory makes Dir also return folders, which the "ok" marker needs.
+        a = Dir(TextBox10.Text + "\ok", FileAttribute.Directory)
+        If a <> "" Then
+            Timer4.Enabled = False
+            Me.TextBox12.Text = ""
+            Dim filename As String()
+            filename = System.IO.Directory.GetFiles(TextBox10.Text + "\dist")
+
+            Dim i As Integer
+            For i = 0 To filename.Length - 1
+                Me.TextBox12.Text = Me.TextBox12.Text + filename(i) + vbNewLine
+            Next
+            Dim s As System.IO.FileInfo
+            Dim sc As String
+            s = My.Computer.FileSystem.GetFileInfo(Me.TextBox12.Text)
+            sc = s.Name
+            Me.TextBox13.Text = sc
+            Me.Timer2.Enabled = True
+            Me.Timer3.Enabled = True
+        End If
+    End Sub
+
+    Private Sub ПропатчитьApkToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ПропатчитьApkToolStripMenuItem.Click
+        Patch.Show()
+    End Sub
+
+    ''' <summary>
+    ''' Polls for the signed output, for example "C:\apps/sign_app.apk". It keeps the timer running
+    ''' until that file appears, then reports and restores the controls.
+    ''' </summary>
+    Private Sub Timer5_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer5.Tick
+        Dim filed As String
+        filed = Dir(TextBox1.Text + "/" + TextBox5.Text)
+        If filed <> "" Then
+            Timer5.Stop()
+            MsgBox("Файл " + TextBox2.Text + " подписан. ", vbInformation)
+
+            Button1.Enabled = True
+            Button3.Enabled = True
+            Me.TextBox5.Enabled = True
+        Else
+            Timer5.Start()
+
+        End If
+    End Sub
+
+    Private Sub TabPage2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TabPage2.Click
+
+    End Sub
+
+    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Dim ATE As String
+        ' The path is relative, so the menu item appears only when the program runs from the
+        ' folder that holds ATE.snapshot.
+        ATE = Dir("ATE.snapshot/ATE.snapshot.exe")
+        If ATE <> "" Then
+            Me.ATE.Visible = True
+        Else
+            Me.ATE.Visible = False
+        End If
+        ' Proverka serves as a counter. "0" + 1 is converted numerically, so the text goes "1",
+        ' "2", "3". The rebuild tools are enabled only when all three files are in the Windows
+        ' folder.
+        Proverka.Text = "0"
+        Dim aapt As String
+        aapt = Dir(Environ$("windir") & "\aapt.exe", FileAttribute.Normal)
+        If aapt <> "" Then
+            Proverka.Text = Proverka.Text + 1
+        End If
+        Dim apktoolbat As String
+        apktoolbat = Dir(Environ$("windir") & "\apktool.bat", FileAttribute.Normal)
+        If apktoolbat <> "" Then
+            Proverka.Text = Proverka.Text + 1
+        End If
+        Dim apktooljar As String
+        apktooljar = Dir(Environ$("windir") & "\apktool.jar", FileAttribute.Normal)
+        If apktooljar <> "" Then
+            Proverka.Text = Proverka.Text + 1
+        End If
+        If Proverka.Text = "3" Then
+            RadioButton1.Enabled = True
+            RadioButton2.Enabled = True
+            CheckBox1.Enabled = True
+        Else
+            RadioButton1.Enabled = False
+            RadioButton2.Enabled = False
+            CheckBox1.Enabled = False
+            MsgBox("apktool не полностью установлен на Вашем компьютере или не установлен вообще. Для установки или переустановки apktool перейдите на официальный сайт http://code.google.com/p/android-apktool/", MsgBoxStyle.Exclamation)
+        End If
+
+       
+
+    End Sub
+
+    Private Sub ПроверитьНаличиеСертификатовВПапкеToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ПроверитьНаличиеСертификатовВПапкеToolStripMenuItem.Click
+        ' Same counting scheme as Proverka. "3" means signapk.jar, testkey.pk8 and
+        ' testkey.x509.pem are all present.
+        proverkacer.Text = "0"
+        FolderBrowserDialog3.ShowDialog()
+        Dim apktooljar As String
+        apktooljar = Dir(FolderBrowserDialog3.SelectedPath + "\signapk.jar", FileAttribute.Normal)
+        If apktooljar <> "" Then
+            proverkacer.Text = proverkacer.Text + 1
+        End If
+        Dim apktoolbat As String
+        apktoolbat = Dir(FolderBrowserDialog3.SelectedPath + "\testkey.pk8", FileAttribute.Normal)
+        If apktoolbat <> "" Then
+            proverkacer.Text = proverkacer.Text + 1
+        End If
+        Dim aapt As String
+        aapt = Dir(FolderBrowserDialog3.SelectedPath + "\testkey.x509.pem", FileAttribute.Normal)
+        If aapt <> "" Then
+            proverkacer.Text = proverkacer.Text + 1
+        End If
+        If proverkacer.Text = "3" Then
+            MsgBox("В данной папке сертификаты присутствуют.", vbInformation)
+        Else
+            MsgBox("В данной папке сертификаты отсутствуют.", vbInformation)
+        End If
+
+    End Sub
+
+    Private Sub Button12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button12.Click
+        OpenFileDialog4.ShowDialog()
+
+        If OpenFileDialog4.FileName <> "" Then
+            Try
+
+                Me.TextBox14.Text = Me.OpenFileDialog4.SafeFileName
+                Me.TextBox15.Text = Me.OpenFileDialog4.FileName
+            Catch
+                MsgBox("Ошибка открытия файла.")
+            End Try
+        End If
+    End Sub
+
+    Private Sub Button13_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button13.Click
+        ' dex2jar.bat is looked up in a dex2jar subfolder of the current directory. pause keeps
+        ' the window open so its output can be read.
+        Shell("CMD /Ccd dex2jar&&dex2jar.bat """ + TextBox15.Text + """&&Pause", vbNormalFocus)
+    End Sub
+
+    Private Sub TextBox14_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox14.TextChanged
+        Button13.Enabled = True
+    End Sub
+End Class
