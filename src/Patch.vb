@@ -1,0 +1,3 @@
+Public Class Patch
+
+End Class
