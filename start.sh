@@ -1,7 +1,9 @@
 #!/bin/bash
-# Starts SmartApkTool under Mono, building it first if needed.
+# Starts SmartApkTool under Mono among the stand-ins in stubs/ (see README), building it first
+# if needed. Its current folder is stubs/, where dex2jar/ and ATE.snapshot/ stand.
 set -e
 cd "$(dirname "$0")"
 [ -f src/bin/Debug/net48/SignAPK.exe ] || dotnet build src/SignAPK.vbproj -v q -nologo
-export MONO_IOMAP=all
-exec mono src/bin/Debug/net48/SignAPK.exe
+source stubs/env.sh
+cd stubs
+mono ../src/bin/Debug/net48/SignAPK.exe

@@ -4,6 +4,7 @@ Public Class Form1Tests
 
     <Fact>
     Public Sub Start_OpensTheTabsAndEnablesApktoolModesOnlyWhenWindirHoldsAllThreeFiles()
+        Dim windir = Environment.GetEnvironmentVariable("windir")
         Using answers As New Answerer
             Environment.SetEnvironmentVariable("windir", Answerer.NewFolder("aapt.exe", "apktool.bat", "apktool.jar"))
             Using form As New Form1
@@ -20,6 +21,7 @@ Public Class Form1Tests
                 Assert.StartsWith("apktool не полностью установлен", answers.Messages.Single())
             End Using
         End Using
+        Environment.SetEnvironmentVariable("windir", windir)
     End Sub
 
     <Fact>
