@@ -64,6 +64,29 @@ Public Class JobsTests
     End Sub
 
     <Fact>
+    Public Sub PackAndSign_SignsTheBuiltApkInTheCertificatesFolder()
+        Using answers As New Answerer, form As New Form1
+            form.Show()
+            form.TabControl1.SelectedTab = form.TabPage2
+            form.RadioButton2.PerformClick()
+            Dim project = Tiny.TinyProject()
+            form.OpenFileDialog3.FileName = Path.Combine(project, "apktool.yml")
+            form.Button6.PerformClick()
+            form.CheckBox1.Checked = True
+            Assert.Equal("Запоковать APK и подписать его", form.Button8.Text)
+            form.FolderBrowserDialog2.SelectedPath = Answerer.NewFolder("signapk.jar", "testkey.pk8")
+            form.Button9.PerformClick()
+            Assert.StartsWith("В данной директории отсутствуют файл подписи и сертификаты.", answers.Messages.Single())
+            Assert.False(form.Button8.Enabled)
+            Dim certificates = Tiny.CertificatesFolder()
+            form.FolderBrowserDialog2.SelectedPath = certificates
+            form.Button9.PerformClick()
+            form.Button8.PerformClick()
+            Assert.True(Answerer.WaitFor(Function() Tiny.Entries(Path.Combine(certificates, "sign_tiny.apk")).Contains("META-INF/MANIFEST.MF") And Not Directory.Exists(Path.Combine(project, "ok"))))
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub Dex2jar_WritesAJarWithTheSmaliClass()
         Using answers As New Answerer, form As New Form1
             form.Show()
