@@ -5,6 +5,7 @@ set -eo pipefail
 cd "$(dirname "$0")"
 dotnet build tests/SignAPK.Tests.vbproj -v q -nologo
 source stubs/env.sh
+rm -rf "${TMPDIR:-/tmp}/signapk-tests"
 runner="${NUGET_PACKAGES:-$HOME/.nuget/packages}/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe"
 xvfb-run -a bash -c 'openbox & mono "$@"' - "$runner" tests/bin/Debug/net48/SignAPK.Tests.dll "$@" | tee /tmp/signapk-tests.log
 awk '/Total:/ { gsub(",", ""); print "tests: " $3 - $7 - $9 " passed, " $7 + $5 " failed" }' /tmp/signapk-tests.log

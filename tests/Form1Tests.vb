@@ -59,6 +59,7 @@ Public Class Form1Tests
             form.ВыходToolStripMenuItem3.PerformClick()
             Assert.True(form.IsDisposed)
             Assert.Empty(Application.OpenForms)
+            ' Application.Exit also posts a quit message; taking it here keeps later message boxes open.
             Application.DoEvents()
         End Using
     End Sub
