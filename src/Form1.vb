@@ -43,7 +43,7 @@ Public Class Form1
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         ' This only previews the commands in TextBox3; Button4 runs them.
-        Me.TextBox3.Text = "cd """ + Me.TextBox1.Text + """"
+        Me.TextBox3.Text = "cd /d """ + Me.TextBox1.Text + """"
         Me.TextBox3.Text = Me.TextBox3.Text + vbCrLf + "java -jar signapk.jar testkey.x509.pem testkey.pk8 """ + Me.TextBox2.Text + """ """ + Me.TextBox5.Text + """"
     End Sub
 
@@ -128,11 +128,11 @@ Public Class Form1
                 Button3.Enabled = False
                 Me.TextBox5.Enabled = False
 
-                Me.TextBox3.Text = "cd """ + Me.TextBox1.Text + """"
+                Me.TextBox3.Text = "cd /d """ + Me.TextBox1.Text + """"
                 Me.TextBox3.Text = Me.TextBox3.Text + vbCrLf + "java -jar signapk.jar testkey.x509.pem testkey.pk8 """ + Me.TextBox2.Text + """ """ + Me.TextBox5.Text + """"
                 ' Shell returns as soon as cmd starts, and the window is hidden. Completion is
                 ' detected only by Timer5 polling for the output file. The "&&" runs java only if
-                ' the cd succeeded.
+                ' the cd, which /d lets change the drive too, succeeded.
                 Shell("CMD /C " + Me.TextBox3.Lines(0) + "&&" + Me.TextBox3.Lines(1), vbHide)
                 ' Timer5 re-enables Button1, Button3 and TextBox5 once TextBox1 + "/" + TextBox5
                 ' exists. Until then the three stay disabled, so a second signing cannot start.
@@ -214,16 +214,16 @@ Public Class Form1
         If Me.CheckBox1.Checked = True Then
             ' The empty "ok" folder is a marker. mkdir runs only after apktool b exits
             ' successfully, and Timer4 waits for it to appear.
-            Shell("CMD /C cd """ + Me.TextBox10.Text + """&&apktool b &&mkdir ok", vbNormalFocus)
+            Shell("CMD /C cd /d """ + Me.TextBox10.Text + """&&apktool b &&mkdir ok", vbNormalFocus)
             Me.Timer4.Enabled = True
 
 
         ElseIf Me.RadioButton1.Checked = True Then
             ' In "start", the first quoted argument is the window title. The empty "" lets the
             ' quoted folder path be taken as the folder to open.
-            Shell("CMD /C cd """ + Me.TextBox9.Text + """&&apktool d """ + Me.TextBox8.Text + """&&@echo Выполнено ;)&&pause&&start """" """ + Me.TextBox9.Text + """", vbNormalFocus)
+            Shell("CMD /C cd /d """ + Me.TextBox9.Text + """&&apktool d """ + Me.TextBox8.Text + """&&@echo Выполнено ;)&&pause&&start """" """ + Me.TextBox9.Text + """", vbNormalFocus)
         ElseIf Me.RadioButton2.Checked = True Then
-            Shell("CMD /C cd """ + Me.TextBox10.Text + """&&apktool b &&@echo Выполнено ;)&&pause&&start """" """ + Me.TextBox10.Text + """", vbNormalFocus)
+            Shell("CMD /C cd /d """ + Me.TextBox10.Text + """&&apktool b &&@echo Выполнено ;)&&pause&&start """" """ + Me.TextBox10.Text + """", vbNormalFocus)
 
         End If
     End Sub
@@ -330,7 +330,7 @@ Public Class Form1
             ' Signs inside the certificate folder because signapk.jar and the keys are named
             ' relatively. It also removes the "ok" marker; if the marker stayed, the next build
             ' would trigger Timer4 at once. Example: app.apk becomes sign_app.apk.
-            Shell("CMD /C cd """ + FolderBrowserDialog2.SelectedPath + """&&java -jar signapk.jar testkey.x509.pem testkey.pk8 """ + TextBox13.Text + """ ""sign_" + TextBox13.Text + """&&rmdir """ + TextBox10.Text + "\ok""&&pause&&start """" """ + FolderBrowserDialog2.SelectedPath + """", vbNormalFocus)
+            Shell("CMD /C cd /d """ + FolderBrowserDialog2.SelectedPath + """&&java -jar signapk.jar testkey.x509.pem testkey.pk8 """ + TextBox13.Text + """ ""sign_" + TextBox13.Text + """&&rmdir """ + TextBox10.Text + "\ok""&&pause&&start """" """ + FolderBrowserDialog2.SelectedPath + """", vbNormalFocus)
 
         End If
 
