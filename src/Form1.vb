@@ -257,7 +257,7 @@ Public Class Form1
 
         Dim i As Integer
         For i = 0 To filename.Length - 1
-            Me.TextBox12.Text = Me.TextBox12.Text + filename(i) + vbNewLine
+            Me.TextBox12.Text = Me.TextBox12.Text + filename(i)
         Next
         Dim s As System.IO.FileInfo
         Dim sc As String

@@ -83,6 +83,10 @@ Public Class JobsTests
             form.Button9.PerformClick()
             form.Button8.PerformClick()
             Assert.True(Answerer.WaitFor(Function() Tiny.Entries(Path.Combine(certificates, "sign_tiny.apk")).Contains("META-INF/MANIFEST.MF") And Not Directory.Exists(Path.Combine(project, "ok"))))
+            form.Button10.PerformClick()
+            form.FolderBrowserDialog2.SelectedPath = Answerer.NewFolder()
+            form.Button11.PerformClick()
+            Assert.True(File.Exists(Path.Combine(form.FolderBrowserDialog2.SelectedPath, "tiny.apk")))
         End Using
     End Sub
 
