@@ -20,7 +20,7 @@ Public Class Form1
     End Sub
 
     Private Sub ВДругуюToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ВДругуюToolStripMenuItem.Click
-        Me.FolderBrowserDialog1.ShowDialog()
+        If Me.FolderBrowserDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
         ' The same three file names are used by every signing command, so renaming any of them
         ' breaks signing.
         My.Computer.Network.DownloadFile("http://certs.example/wp-content/cert/signapk.jar", Me.FolderBrowserDialog1.SelectedPath + "/signapk.jar")

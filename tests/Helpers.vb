@@ -1,12 +1,13 @@
 ''' <summary>
 ''' Answers the program's modal windows while a test drives it: each message box's text is recorded
 ''' and the box closed; file and folder dialogs, whose FileName or SelectedPath the test sets before
-''' they open, are closed as they are.
+''' they open, are closed as they are, with OK unless the test sets another DialogAnswer.
 ''' </summary>
 Friend Class Answerer
     Implements IDisposable
 
     Public ReadOnly Messages As New List(Of String)
+    Public DialogAnswer As DialogResult = DialogResult.OK
     Private WithEvents Ticker As New Timer With {.Interval = 100}
 
     ''' <summary>Also puts the test where start.sh starts the program: in stubs/.</summary>
@@ -19,8 +20,12 @@ Friend Class Answerer
         For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
             If f.Modal Then
                 Dim text = f.GetType().GetField("msgbox_text", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
-                If text IsNot Nothing Then Messages.Add(CStr(text.GetValue(f)))
-                f.Close()
+                If text IsNot Nothing Then
+                    Messages.Add(CStr(text.GetValue(f)))
+                    f.Close()
+                Else
+                    f.DialogResult = DialogAnswer
+                End If
             End If
         Next
     End Sub

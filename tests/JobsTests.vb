@@ -131,6 +131,11 @@ Public Class JobsTests
             Dim other = Answerer.NewFolder()
             form.FolderBrowserDialog1.SelectedPath = other
             form.ВДругуюToolStripMenuItem.PerformClick()
+            answers.DialogAnswer = DialogResult.Cancel
+            Dim cancelled = Answerer.NewFolder()
+            form.FolderBrowserDialog1.SelectedPath = cancelled
+            form.ВДругуюToolStripMenuItem.PerformClick()
+            Assert.Empty(Directory.GetFiles(cancelled))
             For Each folder In {here, other}
                 For Each served In Tiny.ServedFiles
                     Assert.Equal(File.ReadAllBytes(served.Value), File.ReadAllBytes(Path.Combine(folder, served.Key)))
