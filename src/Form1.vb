@@ -3,6 +3,8 @@ Imports System.IO
 
 Public Class Form1
 
+    ' The id of the cmd that Button3 starts to sign, so Timer5 can tell when it has ended.
+    Private signId As Integer
    
 
 
@@ -131,11 +133,12 @@ Public Class Form1
                 Me.TextBox3.Text = "cd /d """ + Me.TextBox1.Text + """"
                 Me.TextBox3.Text = Me.TextBox3.Text + vbCrLf + "java -jar signapk.jar testkey.x509.pem testkey.pk8 """ + Me.TextBox2.Text + """ """ + Me.TextBox5.Text + """"
                 ' Shell returns as soon as cmd starts, and the window is hidden. Completion is
-                ' detected only by Timer5 polling for the output file. The "&&" runs java only if
-                ' the cd, which /d lets change the drive too, succeeded.
-                Shell("CMD /C " + Me.TextBox3.Lines(0) + "&&" + Me.TextBox3.Lines(1), vbHide)
+                ' detected by Timer5 polling for the output file and for the end of cmd. The "&&"
+                ' runs java only if the cd, which /d lets change the drive too, succeeded.
+                signId = Shell("CMD /C " + Me.TextBox3.Lines(0) + "&&" + Me.TextBox3.Lines(1), vbHide)
                 ' Timer5 re-enables Button1, Button3 and TextBox5 once TextBox1 + "/" + TextBox5
-                ' exists. Until then the three stay disabled, so a second signing cannot start.
+                ' exists, or cmd has ended without it. Until then the three stay disabled, so a
+                ' second signing cannot start.
                 Timer5.Start()
 
 
@@ -372,10 +375,13 @@ Public Class Form1
 
     ''' <summary>
     ''' Polls for the signed output, for example "C:\apps/sign_app.apk". It keeps the timer running
-    ''' until that file appears, then reports and restores the controls.
+    ''' until that file appears, or until cmd has ended without it, then reports and restores the
+    ''' controls.
     ''' </summary>
     Private Sub Timer5_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer5.Tick
         Dim filed As String
+        ' Read before the file, so that a cmd that ends after writing it still counts as signed.
+        Dim running As Boolean = Process.GetProcesses().Any(Function(p) p.Id = signId)
         filed = Dir(TextBox1.Text + "/" + TextBox5.Text)
         If filed <> "" Then
             Timer5.Stop()
@@ -384,9 +390,15 @@ Public Class Form1
             Button1.Enabled = True
             Button3.Enabled = True
             Me.TextBox5.Enabled = True
-        Else
+        ElseIf running Then
             Timer5.Start()
+        Else
+            Timer5.Stop()
+            MsgBox("Файл " + TextBox2.Text + " не подписан. ", vbCritical)
 
+            Button1.Enabled = True
+            Button3.Enabled = True
+            Me.TextBox5.Enabled = True
         End If
     End Sub
 

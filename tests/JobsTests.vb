@@ -17,7 +17,7 @@ Public Class JobsTests
     End Sub
 
     <Fact>
-    Public Sub Sign_RefusesAFolderWithoutCertificatesAndABadOutputName()
+    Public Sub Sign_RefusesAFolderWithoutCertificatesAndABadOutputName_AndReportsAFailedSigning()
         Using answers As New Answerer, form As New Form1
             form.Show()
             form.OpenFileDialog1.FileName = Path.Combine(Answerer.NewFolder("signapk.jar", "testkey.x509.pem", "app.apk"), "app.apk")
@@ -32,6 +32,10 @@ Public Class JobsTests
             form.TextBox5.Text = ""
             form.Button3.PerformClick()
             Assert.Equal("Дайте имя выходящему файлу", answers.Messages.Last())
+            form.TextBox5.Text = "sign_other.apk"
+            form.Button3.PerformClick()
+            Assert.True(Answerer.WaitFor(Function() answers.Messages.Contains("Файл other.apk не подписан. ")))
+            Assert.True(form.Button1.Enabled And form.Button3.Enabled)
         End Using
     End Sub
 
