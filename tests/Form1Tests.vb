@@ -5,23 +5,26 @@ Public Class Form1Tests
     <Fact>
     Public Sub Start_OpensTheTabsAndEnablesApktoolModesOnlyWhenWindirHoldsAllThreeFiles()
         Dim windir = Environment.GetEnvironmentVariable("windir")
-        Using answers As New Answerer
-            Environment.SetEnvironmentVariable("windir", Answerer.NewFolder("aapt.exe", "apktool.bat", "apktool.jar"))
-            Using form As New Form1
-                form.Show()
-                Assert.Equal("SmartApkTool", form.Text.Trim())
-                Assert.Equal({"Подписать", "Распаковать / Запаковать", "dex2jar"}, form.TabControl1.TabPages.Cast(Of TabPage)().Select(Function(p) p.Text))
-                Assert.True(form.RadioButton1.Enabled And form.RadioButton2.Enabled)
-                Assert.Empty(answers.Messages)
+        Try
+            Using answers As New Answerer
+                Environment.SetEnvironmentVariable("windir", Answerer.NewFolder("aapt.exe", "apktool.bat", "apktool.jar"))
+                Using form As New Form1
+                    form.Show()
+                    Assert.Equal("SmartApkTool", form.Text.Trim())
+                    Assert.Equal({"Подписать", "Распаковать / Запаковать", "dex2jar"}, form.TabControl1.TabPages.Cast(Of TabPage)().Select(Function(p) p.Text))
+                    Assert.True(form.RadioButton1.Enabled And form.RadioButton2.Enabled)
+                    Assert.Empty(answers.Messages)
+                End Using
+                Environment.SetEnvironmentVariable("windir", Answerer.NewFolder("aapt.exe", "apktool.jar"))
+                Using form As New Form1
+                    form.Show()
+                    Assert.False(form.RadioButton1.Enabled Or form.RadioButton2.Enabled)
+                    Assert.StartsWith("apktool не полностью установлен", answers.Messages.Single())
+                End Using
             End Using
-            Environment.SetEnvironmentVariable("windir", Answerer.NewFolder("aapt.exe", "apktool.jar"))
-            Using form As New Form1
-                form.Show()
-                Assert.False(form.RadioButton1.Enabled Or form.RadioButton2.Enabled)
-                Assert.StartsWith("apktool не полностью установлен", answers.Messages.Single())
-            End Using
-        End Using
-        Environment.SetEnvironmentVariable("windir", windir)
+        Finally
+            Environment.SetEnvironmentVariable("windir", windir)
+        End Try
     End Sub
 
     <Fact>
