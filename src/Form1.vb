@@ -73,8 +73,8 @@ Public Class Form1
 
                 Dim s As System.IO.FileInfo
                 Dim sc As String
-                Dim ansi As String
-                Dim coding As String
+                Dim signapkJar As String
+                Dim testkeyPk8 As String
 
                 s = My.Computer.FileSystem.GetFileInfo(Me.TextBox4.Text)
                 sc = s.DirectoryName 'Директория
@@ -82,20 +82,20 @@ Public Class Form1
                 ' The default output name gets a prefix, for example app.apk becomes sign_app.apk.
                 Me.TextBox5.Text = "sign_" + Me.OpenFileDialog1.SafeFileName
 
-                ansi = Dir(sc + "/signapk.jar")
-                coding = Dir(sc + "/testkey.pk8")
-                Dim errr As String
-                errr = Dir(sc + "/testkey.x509.pem")
+                signapkJar = Dir(sc + "/signapk.jar")
+                testkeyPk8 = Dir(sc + "/testkey.pk8")
+                Dim testkeyPem As String
+                testkeyPem = Dir(sc + "/testkey.x509.pem")
                 ' A String compared with Nothing equals an empty string, so this catches the ""
                 ' Dir returns for a missing file.
-                If ansi = Nothing Then
+                If signapkJar = Nothing Then
                     MsgBox("В данной директории отсутствуют файл подписи и сертификаты.Скачать файл попдписи и сертификаты Вы " + _
                            " можете по ссылке http://tools.example/cer/SignAPK.zip", vbCritical)
                     Me.Button3.Enabled = False
                     Me.TextBox5.Enabled = False
                     Exit Sub
                 End If
-                If coding = Nothing Then
+                If testkeyPk8 = Nothing Then
                     MsgBox("В данной директории отсутствуют файл подписи и сертификаты.Скачать файл попдписи и сертификаты Вы " + _
                            " можете по ссылке http://tools.example/cer/SignAPK.zip", vbCritical)
                     Me.Button3.Enabled = False
@@ -103,7 +103,7 @@ Public Class Form1
                     Exit Sub
                 End If
 
-                If errr = Nothing Then
+                If testkeyPem = Nothing Then
                     MsgBox("В данной директории отсутствуют файл подписи и сертификаты.Скачать файл попдписи и сертификаты Вы " + _
                            " можете по ссылке http://tools.example/cer/SignAPK.zip", vbCritical)
                     Me.Button3.Enabled = False
@@ -272,23 +272,23 @@ Public Class Form1
 
     Private Sub Button9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button9.Click
         Me.FolderBrowserDialog2.ShowDialog()
-        Dim saser As String
-        Dim coding As String
-        Dim ansi As String
-        ansi = Dir(Me.FolderBrowserDialog2.SelectedPath + "/signapk.jar")
-        coding = Dir(Me.FolderBrowserDialog2.SelectedPath + "/testkey.pk8")
-        saser = Dir(Me.FolderBrowserDialog2.SelectedPath + "/testkey.x509.pem")
+        Dim testkeyPem As String
+        Dim testkeyPk8 As String
+        Dim signapkJar As String
+        signapkJar = Dir(Me.FolderBrowserDialog2.SelectedPath + "/signapk.jar")
+        testkeyPk8 = Dir(Me.FolderBrowserDialog2.SelectedPath + "/testkey.pk8")
+        testkeyPem = Dir(Me.FolderBrowserDialog2.SelectedPath + "/testkey.x509.pem")
         ' The ElseIf chain reports only the first missing file. Button8 is enabled only when all
         ' three signing files are present.
-        If ansi = "" Then
+        If signapkJar = "" Then
             MsgBox("В данной директории отсутствуют файл подписи и сертификаты.Скачать файл попдписи и сертификаты Вы " + _
                    " можете по ссылке http://tools.example/cer/SignAPK.zip", vbCritical)
             Me.Button8.Enabled = False
-        ElseIf coding = "" Then
+        ElseIf testkeyPk8 = "" Then
             MsgBox("В данной директории отсутствуют файл подписи и сертификаты.Скачать файл попдписи и сертификаты Вы " + _
                    " можете по ссылке http://tools.example/cer/SignAPK.zip", vbCritical)
             Me.Button8.Enabled = False
-        ElseIf saser = "" Then
+        ElseIf testkeyPem = "" Then
             MsgBox("В данной директории отсутствуют файл подписи и сертификаты.Скачать файл попдписи и сертификаты Вы " + _
                    " можете по ссылке http://tools.example/cer/SignAPK.zip", vbCritical)
             Me.Button8.Enabled = False
@@ -455,19 +455,19 @@ Public Class Form1
         ' testkey.x509.pem are all present.
         proverkacer.Text = "0"
         FolderBrowserDialog3.ShowDialog()
-        Dim apktooljar As String
-        apktooljar = Dir(FolderBrowserDialog3.SelectedPath + "\signapk.jar", FileAttribute.Normal)
-        If apktooljar <> "" Then
+        Dim signapkJar As String
+        signapkJar = Dir(FolderBrowserDialog3.SelectedPath + "\signapk.jar", FileAttribute.Normal)
+        If signapkJar <> "" Then
             proverkacer.Text = proverkacer.Text + 1
         End If
-        Dim apktoolbat As String
-        apktoolbat = Dir(FolderBrowserDialog3.SelectedPath + "\testkey.pk8", FileAttribute.Normal)
-        If apktoolbat <> "" Then
+        Dim testkeyPk8 As String
+        testkeyPk8 = Dir(FolderBrowserDialog3.SelectedPath + "\testkey.pk8", FileAttribute.Normal)
+        If testkeyPk8 <> "" Then
             proverkacer.Text = proverkacer.Text + 1
         End If
-        Dim aapt As String
-        aapt = Dir(FolderBrowserDialog3.SelectedPath + "\testkey.x509.pem", FileAttribute.Normal)
-        If aapt <> "" Then
+        Dim testkeyPem As String
+        testkeyPem = Dir(FolderBrowserDialog3.SelectedPath + "\testkey.x509.pem", FileAttribute.Normal)
+        If testkeyPem <> "" Then
             proverkacer.Text = proverkacer.Text + 1
         End If
         If proverkacer.Text = "3" Then
