@@ -308,9 +308,9 @@ Public Class Form1
     ''' exists in dist.
     ''' </summary>
     Private Sub Timer2_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer2.Tick
-        Dim ansi As String
-        ansi = Dir(TextBox10.Text + "\dist\" + TextBox13.Text)
-        If ansi <> "" Then
+        Dim builtApk As String
+        builtApk = Dir(TextBox10.Text + "\dist\" + TextBox13.Text)
+        If builtApk <> "" Then
             Timer2.Enabled = False
             FileCopy(TextBox12.Text, FolderBrowserDialog2.SelectedPath + "/" + TextBox13.Text)
         End If
@@ -326,9 +326,9 @@ Public Class Form1
     ''' Waits until Timer2's copy of the built file is in the certificate folder before signing it.
     ''' </summary>
     Private Sub Timer3_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer3.Tick
-        Dim pa As String
-        pa = Dir(FolderBrowserDialog2.SelectedPath + "\" + TextBox13.Text)
-        If pa <> "" Then
+        Dim copiedApk As String
+        copiedApk = Dir(FolderBrowserDialog2.SelectedPath + "\" + TextBox13.Text)
+        If copiedApk <> "" Then
             Timer3.Enabled = False
             ' Signs inside the certificate folder because signapk.jar and the keys are named
             ' relatively. It also removes the "ok" marker; if the marker stayed, the next build
@@ -346,10 +346,10 @@ Public Class Form1
     ''' file, and Timer3, which signs it.
     ''' </summary>
     Private Sub Timer4_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer4.Tick
-        Dim a As String
+        Dim okMarker As String
         ' FileAttribute.Directory makes Dir also return folders, which the "ok" marker needs.
-        a = Dir(TextBox10.Text + "\ok", FileAttribute.Directory)
-        If a <> "" Then
+        okMarker = Dir(TextBox10.Text + "\ok", FileAttribute.Directory)
+        If okMarker <> "" Then
             Timer4.Enabled = False
             Me.TextBox12.Text = ""
             Dim filename As String()
@@ -379,11 +379,11 @@ Public Class Form1
     ''' controls.
     ''' </summary>
     Private Sub Timer5_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer5.Tick
-        Dim filed As String
+        Dim signedApk As String
         ' Read before the file, so that a cmd that ends after writing it still counts as signed.
         Dim running As Boolean = Process.GetProcesses().Any(Function(p) p.Id = signId)
-        filed = Dir(TextBox1.Text + "/" + TextBox5.Text)
-        If filed <> "" Then
+        signedApk = Dir(TextBox1.Text + "/" + TextBox5.Text)
+        If signedApk <> "" Then
             Timer5.Stop()
             MsgBox("Файл " + TextBox2.Text + " подписан. ", vbInformation)
 
@@ -407,11 +407,11 @@ Public Class Form1
     End Sub
 
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Dim ATE As String
+        Dim ateExe As String
         ' The path is relative, so the menu item appears only when the program runs from the
         ' folder that holds ATE.snapshot.
-        ATE = Dir("ATE.snapshot/ATE.snapshot.exe")
-        If ATE <> "" Then
+        ateExe = Dir("ATE.snapshot/ATE.snapshot.exe")
+        If ateExe <> "" Then
             Me.ATE.Visible = True
         Else
             Me.ATE.Visible = False
