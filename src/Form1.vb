@@ -298,7 +298,7 @@ Public Class Form1
 
     End Sub
 
-    Private Sub ПроверитьНаличиеФайловToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ATE.Click
+    Private Sub ATE_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ATE.Click
         Shell("ATE.snapshot/ATE.snapshot.exe", vbNormalFocus)
         Me.WindowState = FormWindowState.Minimized
     End Sub
