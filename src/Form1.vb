@@ -71,21 +71,19 @@ Public Class Form1
                 ' Button3 and TextBox5, so a failing check can still disable them afterwards.
                 Me.TextBox2.Text = Me.OpenFileDialog1.SafeFileName
 
-                Dim s As System.IO.FileInfo
-                Dim sc As String
+                Dim folder As String
                 Dim signapkJar As String
                 Dim testkeyPk8 As String
 
-                s = My.Computer.FileSystem.GetFileInfo(Me.TextBox4.Text)
-                sc = s.DirectoryName 'Директория
-                Me.TextBox1.Text = sc
+                folder = My.Computer.FileSystem.GetFileInfo(Me.TextBox4.Text).DirectoryName
+                Me.TextBox1.Text = folder
                 ' The default output name gets a prefix, for example app.apk becomes sign_app.apk.
                 Me.TextBox5.Text = "sign_" + Me.OpenFileDialog1.SafeFileName
 
-                signapkJar = Dir(sc + "/signapk.jar")
-                testkeyPk8 = Dir(sc + "/testkey.pk8")
+                signapkJar = Dir(folder + "/signapk.jar")
+                testkeyPk8 = Dir(folder + "/testkey.pk8")
                 Dim testkeyPem As String
-                testkeyPem = Dir(sc + "/testkey.x509.pem")
+                testkeyPem = Dir(folder + "/testkey.x509.pem")
                 ' A String compared with Nothing equals an empty string, so this catches the ""
                 ' Dir returns for a missing file.
                 If signapkJar = Nothing Then
@@ -201,12 +199,7 @@ Public Class Form1
                 Me.TextBox6.Text = OpenFileDialog2.FileName
                 Me.TextBox8.Text = OpenFileDialog2.SafeFileName
 
-                Dim sc As String
-                Dim s As System.IO.FileInfo
-
-                s = My.Computer.FileSystem.GetFileInfo(Me.TextBox6.Text)
-                sc = s.DirectoryName 'Директория
-                Me.TextBox9.Text = sc
+                Me.TextBox9.Text = My.Computer.FileSystem.GetFileInfo(Me.TextBox6.Text).DirectoryName
             Catch
                 MsgBox("Ошибка открытия файла.")
             End Try
@@ -240,12 +233,7 @@ Public Class Form1
                 Me.TextBox7.Text = OpenFileDialog3.FileName
                 Me.TextBox11.Text = OpenFileDialog3.SafeFileName
 
-                Dim sc As String
-                Dim s As System.IO.FileInfo
-
-                s = My.Computer.FileSystem.GetFileInfo(Me.TextBox7.Text)
-                sc = s.DirectoryName 'Директория
-                Me.TextBox10.Text = sc
+                Me.TextBox10.Text = My.Computer.FileSystem.GetFileInfo(Me.TextBox7.Text).DirectoryName
             Catch
                 MsgBox("Ошибка открытия файла.")
             End Try
@@ -262,11 +250,7 @@ Public Class Form1
         For i = 0 To filename.Length - 1
             Me.TextBox12.Text = Me.TextBox12.Text + filename(i)
         Next
-        Dim s As System.IO.FileInfo
-        Dim sc As String
-        s = My.Computer.FileSystem.GetFileInfo(Me.TextBox12.Text)
-        sc = s.Name
-        Me.TextBox13.Text = sc
+        Me.TextBox13.Text = My.Computer.FileSystem.GetFileInfo(Me.TextBox12.Text).Name
 
     End Sub
 
@@ -359,11 +343,7 @@ Public Class Form1
             For i = 0 To filename.Length - 1
                 Me.TextBox12.Text = Me.TextBox12.Text + filename(i)
             Next
-            Dim s As System.IO.FileInfo
-            Dim sc As String
-            s = My.Computer.FileSystem.GetFileInfo(Me.TextBox12.Text)
-            sc = s.Name
-            Me.TextBox13.Text = sc
+            Me.TextBox13.Text = My.Computer.FileSystem.GetFileInfo(Me.TextBox12.Text).Name
             Me.Timer2.Enabled = True
             Me.Timer3.Enabled = True
         End If
